@@ -9,4 +9,15 @@ Public Class LibraryTests
             Assert.NotNull(image.GetValue(Nothing))
         Next
     End Sub
+
+    <Fact>
+    Public Sub StartOpensMainFormWithLogo()
+        Dim app As New Global.Library.My.MyApplication()
+        GetType(Global.Library.My.MyApplication).GetMethod("OnCreateMainForm", Hidden).Invoke(app, Nothing)
+        Using form As Form = GetType(Global.Library.My.MyApplication).GetProperty("MainForm", Hidden).GetValue(app)
+            form.Show()
+            Assert.Equal("Library", form.Text)
+            Assert.NotNull(form.Controls.OfType(Of PictureBox)().Single().Image)
+        End Using
+    End Sub
 End Class

@@ -1,0 +1,3 @@
+Public Class FrmMain
+
+End Class
